@@ -396,6 +396,76 @@ endloop:
         If thefont.Italic Then HEAD0(rcnum).ittype0 = "1" Else HEAD0(rcnum).ittype0 = "0"
         If thefont.Underline Then HEAD0(rcnum).underline0 = "1" Else HEAD0(rcnum).underline0 = "0"
     End Sub
+    ''' <summary>
+    ''' The Font that a record names; a record with no font name gives a default font.
+    ''' </summary>
+    Private Function GetFontFromRecord(ByVal rcnum As Integer) As Font
+
+        Dim style As FontStyle = FontStyle.Regular
+
+        If Trim(HEAD0(rcnum).fontname0) = "" Then Return New Font("Microsoft Sans Serif", 12)
+        If Trim(HEAD0(rcnum).boldtype0) = "1" Then style = style Or FontStyle.Bold
+        If Trim(HEAD0(rcnum).ittype0) = "1" Then style = style Or FontStyle.Italic
+        If Trim(HEAD0(rcnum).underline0) = "1" Then style = style Or FontStyle.Underline
+
+        Return New Font(Trim(HEAD0(rcnum).fontname0), CSng(Val(HEAD0(rcnum).sizenum0)), style)
+
+    End Function
+    ''' <summary>
+    ''' Lets the user pick the font and colour of the record that sender stands for, keeps them in
+    ''' the record and shows them on its layout label.
+    ''' </summary>
+    Private Sub ChangeFont(ByVal sender As Object)
+
+        Dim rcnum As Integer = GetRecordNum(sender)
+        Dim s As Label = GetDisplayLabel(rcnum)
+
+        FontDialog1.Font = GetFontFromRecord(rcnum)
+        FontDialog1.Color = Color.FromName(Trim(HEAD0(rcnum).colorname0))
+        If FontDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+        SetFontInRecord(FontDialog1.Font, FontDialog1.Color, rcnum)
+        If s IsNot Nothing Then UpdateLabel(s)
+
+    End Sub
+    ''' <summary>
+    ''' Lets the user pick an image file: the box shows it and the record keeps its path. Cancel
+    ''' changes nothing.
+    ''' </summary>
+    Private Sub SetPictureBoxImage(ByVal box As PictureBox, ByVal rcnum As Integer)
+
+        OpenFileDialog1.FileName = ""
+        OpenFileDialog1.Filter = "Images|*.bmp;*.jpg;*.jpeg;*.gif;*.png|All files|*.*"
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+        box.BackgroundImage = LoadImage(OpenFileDialog1.FileName)
+        HEAD0(rcnum).textdata0 = OpenFileDialog1.FileName
+
+    End Sub
+    ''' <summary>
+    ''' Prints one payment option at x, y: its image (the record four after its text record) at
+    ''' the size of its box on screen, and its three lines beside it in the text record's font.
+    ''' </summary>
+    Private Sub PrintPaymentOption(ByVal e As Object, ByVal textrec As Integer, ByVal x As Integer, ByVal y As Integer)
+
+        Dim lines As String() = SplitPayText(textrec)
+        Dim thefont As Font = GetFontFromRecord(textrec)
+        Dim n As Integer
+
+        PrintImage(e, LoadImage(HEAD0(textrec + 4).textdata0), x, y, 53, 57)
+
+        PFontName = thefont.Name
+        PFontSize = thefont.Size
+        PFontBold = thefont.Bold
+        PFontItalic = thefont.Italic
+        PFontUnderline = thefont.Underline
+        PForeColor = Color.FromName(Trim(HEAD0(textrec).colorname0))
+
+        For n = 1 To 3
+            PrintText(e, lines(n), x + 59, y + 19 * (n - 1), True)
+        Next
+
+    End Sub
     Private Sub UpdateLabel(ByVal sender As Label)
 
         Dim rcnum As Integer

@@ -1,5 +1,8 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Letterhead
     Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1840,4 +1843,34 @@ Partial Class Letterhead
 
     End Sub
 
+    Friend WithEvents RareGraphicsExport As RareFind.DigitalDocumentCreation.Graphics
+    Friend WithEvents texitbut As System.Windows.Forms.Button
+    Friend WithEvents Tminbut As System.Windows.Forms.Button
+    Friend WithEvents copyBut As System.Windows.Forms.Button
+    Friend WithEvents PinNumbersBut As System.Windows.Forms.Button
+    Friend WithEvents SaveBut As System.Windows.Forms.Button
+    Friend WithEvents PrintBut As System.Windows.Forms.Button
+    Friend WithEvents ExitBut As System.Windows.Forms.Button
+    Friend WithEvents topbarPanel As System.Windows.Forms.Panel
+    Friend WithEvents topbutpanel As System.Windows.Forms.Panel
+    Friend WithEvents biznamelabel As System.Windows.Forms.Label
+    Friend WithEvents HelpPanel As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents LogoBackPanel As System.Windows.Forms.Panel
+    Friend WithEvents LogoLabel As System.Windows.Forms.Label
+    Friend WithEvents LogoImageBut As System.Windows.Forms.Button
+    Friend WithEvents LogoScaleBut As System.Windows.Forms.Button
+    Friend WithEvents LogoClearBut As System.Windows.Forms.Button
+    Friend WithEvents Pay2ImageBut As System.Windows.Forms.Button
+    Friend WithEvents Pay3ImageBut As System.Windows.Forms.Button
+    Friend WithEvents Pay4ImageBut As System.Windows.Forms.Button
+    Friend WithEvents PO3Label As System.Windows.Forms.Label
+    Friend WithEvents PO4Label As System.Windows.Forms.Label
+    Friend WithEvents CursorPosTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents CursorLabelComma As System.Windows.Forms.Label
+    Friend WithEvents SeparatorLabel As System.Windows.Forms.Label
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 End Class

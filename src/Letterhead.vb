@@ -42,10 +42,14 @@ Partial Public Class Letterhead
     Friend WithEvents headopt4 As System.Windows.Forms.RadioButton
 
     Public Const PAY2TEXT As Integer = 10
+    Public Const PAY3TEXT As Integer = 11
+    Public Const PAY4TEXT As Integer = 12
     Public Const PAY1PIC As Integer = 13
     Public Const PAY2PIC As Integer = 14
     Public Const PAY3PIC As Integer = 15
     Public Const LOGO As Integer = 17
+    ''' <summary>The data file of the four letterheads, in the current folder.</summary>
+    Public Const HEADFILE As String = "letterhead.fil"
     Public MouseIsDown As Integer
     Public SelectedObject As Object
     Private offset_x As Integer
@@ -53,7 +57,7 @@ Partial Public Class Letterhead
     Private TaxInvoiceDefaultPos As System.Drawing.Point
     Private LogoImage As System.Drawing.Bitmap
 
-    Private Sub SaveBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveBut.Click
         ' Work is saved before the menu program starts and this program ends.
         SaveAll(1)
         NameBox.Focus()
@@ -73,7 +77,8 @@ Partial Public Class Letterhead
     '   *******************************************************************************
     Private Sub NameFontBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameFontBut.Click, _
         Spare1FontBut.Click, EmailFontBut.Click, ABNFontBut.Click, PhoneFontBut.Click, _
-        AddressFontBut.Click, CityFontBut.Click, Spare2FontBut.Click
+        AddressFontBut.Click, CityFontBut.Click, Spare2FontBut.Click, _
+        Pay1FontBut.Click, Pay2FontBut.Click, Pay3FontBut.Click, Pay4FontBut.Click
         ChangeFont(sender)
     End Sub
 
@@ -85,7 +90,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub Tminbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Tminbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tminbut.Click
         NameBox.Focus()
         Me.WindowState = FormWindowState.Minimized
     End Sub
@@ -110,7 +115,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texitbut.Click, ExitBut.Click
         Dim a As Integer
         NameBox.Focus()
         ' Yes saves and exits, No exits without saving, and Cancel stays on the screen.
@@ -133,7 +138,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub LogoClearBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LogoClearBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoClearBut.Click
         ' Clearing puts in the white image and resets the logo to 100 by 100 pixels at 20,20. The
         ' logo record's text is emptied as well.
         LogoImage = My.Resources.white
@@ -209,7 +214,7 @@ Partial Public Class Letterhead
         End If
     End Sub
 
-    Private Sub copyBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub copyBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles copyBut.Click
         Dim headnumt As Integer
         headnumt = headnum
         ' Copying works by pointing headnum at the source layout for loadpage only. The loaded
@@ -235,7 +240,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub PinNumbersBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PinNumbersBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PinNumbersBut.Click
         NameBox.Focus()
         ' password is set to 1 before the dialog opens. The PIN dialog opens only if it is still
         ' nonzero after PasswordForm closes.
@@ -254,7 +259,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub HelpBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HelpBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpBut.Click
         NameBox.Focus()
         loadhelp("dzmain.htm")
     End Sub
@@ -267,7 +272,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub PrintBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintBut.Click
         NameBox.Focus()
         ' Saving first makes the printout match the screen. doctype 1 makes
         ' PrintDocument1_PrintPage call PrintLetterhead.
@@ -286,7 +291,8 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub NameDisplayLabel_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NameDisplayLabel_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NameDisplayLabel.MouseClick, AddressDisplayLabel.MouseClick, CityDisplayLabel.MouseClick, PhoneDisplayLabel.MouseClick, _
+        ABNDisplayLabel.MouseClick, EmailDisplayLabel.MouseClick, Spare1Displaylabel.MouseClick, Spare2DisplayLabel.MouseClick
         If e.Button = MouseButtons.Right Then
             ' The label is mapped to its matching font button, so ChangeFont gets the same
             ' argument as when that button is clicked.
@@ -301,7 +307,7 @@ Partial Public Class Letterhead
         End If
     End Sub
 
-    Private Sub LogoPicThumb_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LogoPicThumb_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoPicThumb.DoubleClick, LogoImageBut.Click
         SetPictureBoxImage(LogoPicThumb, LOGO)
         ' The image chosen for the thumbnail is also shown on the layout panel, so both display
         ' the same logo.
@@ -314,15 +320,15 @@ Partial Public Class Letterhead
         SetPictureBoxImage(Pay1PicBox, PAY1PIC)
     End Sub
 
-    Private Sub Pay2PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Pay2PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay2ImageBut.Click
         SetPictureBoxImage(Pay2PicBox, PAY2PIC)
     End Sub
 
-    Private Sub Pay3PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Pay3PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay3ImageBut.Click
         SetPictureBoxImage(Pay3PicBox, PAY3PIC)
     End Sub
 
-    Private Sub Pay4PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Pay4PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay4ImageBut.Click
         SetPictureBoxImage(Pay4PicBox, 16)
     End Sub
 
@@ -334,7 +340,9 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub NameDisplayLabel_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NameDisplayLabel_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NameDisplayLabel.MouseDown, AddressDisplayLabel.MouseDown, CityDisplayLabel.MouseDown, PhoneDisplayLabel.MouseDown, _
+        ABNDisplayLabel.MouseDown, EmailDisplayLabel.MouseDown, Spare1Displaylabel.MouseDown, Spare2DisplayLabel.MouseDown, _
+        TaxInvoiceDisplayLabel.MouseDown, LogoImagePanel.MouseDown, logoResizeLabel.MouseDown
         ' Only a left press with no drag already running starts a drag, so a second press cannot
         ' replace SelectedObject halfway through.
         If e.Button = MouseButtons.Left And MouseIsDown = 0 Then
@@ -418,6 +426,7 @@ Partial Public Class Letterhead
     '   Date:       03/04/08
     '   *******************************************************************************
     Private Sub ExitBut_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.MouseEnter, _
+        ExitBut.MouseEnter, PrintBut.MouseEnter, _
         DisplayPanel.MouseEnter, Panel2.MouseEnter, NameFontBut.MouseEnter, NameBox.MouseEnter, NameLabel.MouseEnter, _
         Spare1FontBut.MouseEnter, Spare1Box.MouseEnter, Spare1Label.MouseEnter, _
         EmailFontBut.MouseEnter, EmailBox.MouseEnter, EmailLabel.MouseEnter, _
@@ -432,14 +441,14 @@ Partial Public Class Letterhead
         helpbox.Text = sender.Tag
     End Sub
 
-    Private Sub LogoImagePanel_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LogoImagePanel_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoImagePanel.MouseEnter
         ' The resize handle is shown only while the mouse is over the logo. Leaving the display
         ' panel hides it again.
         logoResizeLabel.Visible = True
         helpbox.Text = sender.tag
     End Sub
 
-    Private Sub Panel5_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel5_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel5.MouseEnter
         helpbox.Text = "Shows the location of the cursor over the letterhead. Useful for positioning objects."
     End Sub
 
@@ -478,7 +487,8 @@ Partial Public Class Letterhead
         End If
     End Sub
 
-    Private Sub NameDisplayLabel_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub NameDisplayLabel_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NameDisplayLabel.MouseMove, AddressDisplayLabel.MouseMove, CityDisplayLabel.MouseMove, PhoneDisplayLabel.MouseMove, _
+        ABNDisplayLabel.MouseMove, EmailDisplayLabel.MouseMove, Spare1Displaylabel.MouseMove, Spare2DisplayLabel.MouseMove
         ' Label mouse coordinates are relative to the label. Adding its Left and Top gives the
         ' same panel-based reading that DisplayPanel_MouseMove shows.
         CursorLabelX.Text = Format((e.X + sender.left) / 3.94, "0.0")
@@ -556,7 +566,7 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub Letterhead_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Letterhead_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         If e.KeyCode = Keys.F1 Then
             NameBox.Focus()
             HelpBut_Click(HelpBut, Nothing)
@@ -590,7 +600,7 @@ Partial Public Class Letterhead
         End If
     End Sub
 
-    Private Sub PrintAlignCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintAlignCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAlignCheck.CheckedChanged
         If PrintAlignCheck.Checked Then
             ' Turning print align on moves the tax invoice label back to its default position
             ' before the position is stored below.
@@ -612,7 +622,7 @@ Partial Public Class Letterhead
         HEAD0(1).height0 = Trim(Str(TaxInvoiceDisplayLabel.Top))
     End Sub
 
-    Private Sub UnderlineCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnderlineCheck_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlineCheck.CheckedChanged
         UnderlineLabel.Visible = UnderlineCheck.Checked
         If UnderlineCheck.Checked Then
             ' The underline flag is kept in the LOGO record's underline0 field.
@@ -622,11 +632,11 @@ Partial Public Class Letterhead
         End If
     End Sub
 
-    Private Sub Panel6_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Panel6_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel6.Paint
         panborder(sender, e, 202, 153, 40)
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         If doctype = 1 Then
             PrintLetterhead(e)
         End If
@@ -638,6 +648,78 @@ Partial Public Class Letterhead
             e.HasMorePages = True
         End If
         Me.Focus()
+    End Sub
+
+    '   *******************************************************************************
+    '   Name:       Letterhead_Load
+    '   Calls       loadone,loadpage
+    '   Purpose:    Reads the setup record and shows letterhead headnum
+    '   Variables:  non returned
+    '   *******************************************************************************
+    Private Sub Letterhead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        TaxInvoiceDefaultPos = TaxInvoiceDisplayLabel.Location
+        loadone("CompSetup" + computer + ".fil", 0, 1, 26, compsetupln)
+        loadpage()
+    End Sub
+
+    '   *******************************************************************************
+    '   Name:       loadpage
+    '   Calls       getrecord,LoadImage,LoadValues
+    '   Purpose:    Reads the NUM_RECORDS records of letterhead headnum from the data file
+    '               and shows them
+    '   Variables:  non returned
+    '   *******************************************************************************
+    Sub loadpage()
+        Dim rcnum As Integer
+        For rcnum = 1 To NUM_RECORDS
+            HEAD0(rcnum) = New head
+            getrecord(HEADFILE, (headnum - 1) * NUM_RECORDS + rcnum, 27, 192, HEAD0(rcnum))
+            ' A record never saved has no colour, which would show and print as invisible.
+            If Trim(HEAD0(rcnum).colorname0) = "" Then HEAD0(rcnum).colorname0 = "Black"
+        Next
+        LogoImage = LoadImage(HEAD0(LOGO).textdata0)
+        If LogoImage Is Nothing Then LogoImage = My.Resources.white
+        LogoPicThumb.BackgroundImage = LogoImage
+        Pay1PicBox.BackgroundImage = LoadImage(HEAD0(PAY1PIC).textdata0)
+        Pay2PicBox.BackgroundImage = LoadImage(HEAD0(PAY2PIC).textdata0)
+        Pay3PicBox.BackgroundImage = LoadImage(HEAD0(PAY3PIC).textdata0)
+        Pay4PicBox.BackgroundImage = LoadImage(HEAD0(16).textdata0)
+        LoadValues()
+        ' A letterhead never saved has no logo size; it starts as Clear leaves it.
+        If Val(HEAD0(LOGO).width0) = 0 Then LogoClearBut_Click(LogoClearBut, Nothing)
+    End Sub
+
+    '   *******************************************************************************
+    '   Name:       SaveAll
+    '   Calls       UpdateRecords,SavePayText,putrecord
+    '   Purpose:    Takes the screen into HEAD0 and writes the records of letterhead headnum
+    '   Variables:  flag: 1 when the program ends, 0 otherwise; both save alike
+    '   *******************************************************************************
+    Sub SaveAll(ByVal flag As Integer)
+        Dim rcnum As Integer
+        UpdateRecords()
+        SavePayText()
+        For rcnum = 1 To NUM_RECORDS
+            putrecord(HEADFILE, (headnum - 1) * NUM_RECORDS + rcnum, 27, 192, HEAD0(rcnum))
+        Next
+    End Sub
+
+    ''' <summary>The image in the file that a record names, or Nothing when there is none.</summary>
+    Private Function LoadImage(ByVal path As String) As Bitmap
+        If Trim(path) = "" OrElse Not IO.File.Exists(Trim(path)) Then Return Nothing
+        Return New Bitmap(Trim(path))
+    End Function
+
+    '   *******************************************************************************
+    '   Name:       LogoScaleBut_Click
+    '   Calls       non
+    '   Purpose:    Sets the logo's height to keep the image's proportions at its width
+    '   Variables:  non returned
+    '   *******************************************************************************
+    Private Sub LogoScaleBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoScaleBut.Click
+        NameBox.Focus()
+        LogoImagePanel.Height = LogoImagePanel.Width * LogoImage.Height / LogoImage.Width
+        HEAD0(LOGO).height0 = Trim(Str$(LogoImagePanel.Height))
     End Sub
 
 End Class
