@@ -472,6 +472,10 @@ endloop:
 
         rcnum = GetRecordNum(sender)
 
+        ' Text and font come before the place: an auto-sized label anchored on the right grows
+        ' to the left, which would move it off its stored place.
+        sender.Text = Trim(HEAD0(rcnum).textdata0)
+        sender.Font = GetFontFromRecord(rcnum)
         sender.Left = Val(HEAD0(rcnum).leftpos0)
         sender.Top = Val(HEAD0(rcnum).toppos0)
 
@@ -481,8 +485,6 @@ endloop:
         If Val(HEAD0(rcnum).leftpos0) = 0 Then sender.Left = DisplayPanel.Width / 2
 
         If Val(HEAD0(rcnum).toppos0) = 0 Then sender.Top = PAY2TEXT + (20 * rcnum)
-        sender.Text = Trim(HEAD0(rcnum).textdata0)
-        sender.Font = GetFontFromRecord(rcnum)
         sender.ForeColor = Color.FromName(Trim(HEAD0(rcnum).colorname0))
 
         ' The title label follows the name only when the name is not blank.

@@ -658,6 +658,9 @@ Partial Public Class Letterhead
     '   *******************************************************************************
     Private Sub Letterhead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TaxInvoiceDefaultPos = TaxInvoiceDisplayLabel.Location
+        ' The window takes its own size before the stored places are put on it, or the labels
+        ' anchored on the right would move as it does.
+        Me.PerformLayout()
         loadone("CompSetup" + computer + ".fil", 0, 1, 26, compsetupln)
         loadpage()
     End Sub
@@ -674,6 +677,8 @@ Partial Public Class Letterhead
         For rcnum = 1 To NUM_RECORDS
             HEAD0(rcnum) = New head
             getrecord(HEADFILE, (headnum - 1) * NUM_RECORDS + rcnum, 27, 192, HEAD0(rcnum))
+            ' A letterhead never saved, but before one saved later in the file, reads as NULs.
+            If Strings.Left(HEAD0(rcnum).colorname0, 1) = Chr(0) Then HEAD0(rcnum) = New head
             ' A record never saved has no colour, which would show and print as invisible.
             If Trim(HEAD0(rcnum).colorname0) = "" Then HEAD0(rcnum).colorname0 = "Black"
         Next

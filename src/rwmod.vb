@@ -14,7 +14,7 @@ Module rwmod
     '   *******************************************************************************
     Public Sub loadprogram(ByVal progname As String, ByVal winstyle As Integer, ByVal waitflag As Integer)
         Dim prog As New Process
-        prog.StartInfo.FileName = IO.Path.Combine(Application.StartupPath, progname)
+        prog.StartInfo.FileName = IO.Path.Combine(My.Application.Info.DirectoryPath, progname)
         prog.StartInfo.WorkingDirectory = CurDir()
         prog.StartInfo.UseShellExecute = False
         prog.Start()
@@ -64,7 +64,13 @@ Module rwmod
     '   Variables:  non returned
     '   *******************************************************************************
     Public Sub loadhelp(ByVal page As String)
-        Process.Start(IO.Path.Combine(Application.StartupPath, page))
+        Dim path As String = IO.Path.Combine(My.Application.Info.DirectoryPath, page)
+        ' Mono opens no document by itself; the desktop's opener does.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & path & """")
+        Else
+            Process.Start(path)
+        End If
     End Sub
 
     '   *******************************************************************************

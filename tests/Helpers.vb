@@ -1,0 +1,88 @@
+Imports System.Reflection
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: a fresh data folder, the main window opened as the program opens it,
+''' raising a control's events as Windows Forms does, and answering the modal dialogs that the
+''' code opens, from a timer, as a user would.
+''' </summary>
+Public Module Helpers
+
+    ''' <summary>A new empty data folder, made the current folder as the suite runs the Designer.</summary>
+    Public Function NewDataFolder() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "designer-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        ChDir(folder)
+        Return folder
+    End Function
+
+    ''' <summary>The main window on letterhead 1, in a new data folder unless keepFolder.</summary>
+    Public Function OpenDesigner(Optional ByVal keepFolder As Boolean = False) As Letterhead
+        If Not keepFolder Then NewDataFolder()
+        headnum = 1
+        Dim form As New Letterhead
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
+    End Sub
+
+    Public Function Mouse(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left) As MouseEventArgs
+        Return New MouseEventArgs(button, 1, x, y, 0)
+    End Function
+
+    ''' <summary>Types text into a box: the text changes, then the key comes up.</summary>
+    Public Sub TypeInto(ByVal box As TextBox, ByVal text As String)
+        box.Focus()
+        box.Text = text
+        Raise(box, "KeyUp", New KeyEventArgs(Keys.End))
+    End Sub
+
+    Private ReadOnly steps As New Queue(Of Action(Of Form))
+    Private WithEvents dialogTimer As New Timer With {.Interval = 100}
+    Private lastDialog As Form
+
+    ''' <summary>Each step is done, in turn, to the next modal window that opens.</summary>
+    Public Sub OnDialogs(ByVal ParamArray answers As Action(Of Form)())
+        steps.Clear()
+        For Each answer As Action(Of Form) In answers
+            steps.Enqueue(answer)
+        Next
+        lastDialog = Nothing
+        dialogTimer.Start()
+    End Sub
+
+    Private Sub dialogTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles dialogTimer.Tick
+        Dim open As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
+        Dim dialog As Form = open.LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+        If dialog Is Nothing Or steps.Count = 0 Then Exit Sub
+        If dialog Is lastDialog Then Exit Sub
+        lastDialog = dialog
+        steps.Dequeue()(dialog)
+        If steps.Count = 0 Then dialogTimer.Stop()
+    End Sub
+
+    ''' <summary>A step that clicks the dialog's button of that text.</summary>
+    Public Function Click(ByVal text As String) As Action(Of Form)
+        Return Sub(dialog) FindAll(Of Button)(dialog).First(Function(b) b.Text.Replace("&", "").Trim() = text).PerformClick()
+    End Function
+
+    ''' <summary>Types text into the dialog's first text box and presses OK.</summary>
+    Public Sub Answer(ByVal dialog As Form, ByVal text As String)
+        FindAll(Of TextBox)(dialog).First().Text = text
+        Click("OK")(dialog)
+    End Sub
+
+    Public Function FindAll(Of T As Control)(ByVal parent As Control) As List(Of T)
+        Dim found As New List(Of T)
+        For Each child As Control In parent.Controls
+            If TypeOf child Is T Then found.Add(CType(child, T))
+            found.AddRange(FindAll(Of T)(child))
+        Next
+        Return found
+    End Function
+
+End Module
