@@ -139,7 +139,7 @@ Partial Public Class Letterhead
             ' 1 gives names like BWlist1.PDF.
             digdoc.DOCProperties.Save.FileName = CurDir() & "\documents\BWlist" & Trim$(Str$(doctype)) & ".DOC"
 
-            digdoc.HTMLProperties.Save.FileName = CurDir() & "\documents\Blist" & Trim$(Str$(doctype)) & ".HTM"
+            digdoc.HTMLProperties.Save.FileName = CurDir() & "\documents\BWlist" & Trim$(Str$(doctype)) & ".HTM"
 
             digdoc.ImageProperties.Save.FileName = CurDir() & "\documents\BWlist" & Trim$(Str$(doctype)) & ".JPG"
 

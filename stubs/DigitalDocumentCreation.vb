@@ -144,15 +144,13 @@ Namespace RareFind.DigitalDocumentCreation
             pages.Clear()
         End Sub
 
-        ''' <summary>Starts an A4 page at 150 dots an inch, drawn on in hundredths of an inch.</summary>
+        ''' <summary>Starts an A4 page at 100 dots an inch: a pixel is a hundredth of an inch.</summary>
         Public Sub BeginPage()
-            Dim page As New Bitmap(1240, 1754)
-            page.SetResolution(150, 150)
+            Dim page As New Bitmap(827, 1169)
+            page.SetResolution(100, 100)
             pages.Add(page)
             PageGraphics = System.Drawing.Graphics.FromImage(page)
             PageGraphics.Clear(Color.White)
-            PageGraphics.PageUnit = GraphicsUnit.Inch
-            PageGraphics.PageScale = 0.01F
         End Sub
 
         Public Sub EndPage()

@@ -61,6 +61,8 @@ Public Module Helpers
         If dialog Is Nothing Or steps.Count = 0 Then Exit Sub
         If dialog Is lastDialog Then Exit Sub
         lastDialog = dialog
+        ' A dialog that closes may be shown again, as the same window.
+        AddHandler dialog.VisibleChanged, Sub() If Not dialog.Visible And dialog Is lastDialog Then lastDialog = Nothing
         steps.Dequeue()(dialog)
         If steps.Count = 0 Then dialogTimer.Stop()
     End Sub
@@ -70,11 +72,37 @@ Public Module Helpers
         Return Sub(dialog) FindAll(Of Button)(dialog).First(Function(b) b.Text.Replace("&", "").Trim() = text).PerformClick()
     End Function
 
-    ''' <summary>Types text into the dialog's first text box and presses OK.</summary>
-    Public Sub Answer(ByVal dialog As Form, ByVal text As String)
+    ''' <summary>Types text into the dialog's first text box and presses the button.</summary>
+    Public Sub Answer(ByVal dialog As Form, ByVal text As String, Optional ByVal button As String = "OK")
         FindAll(Of TextBox)(dialog).First().Text = text
-        Click("OK")(dialog)
+        Click(button)(dialog)
     End Sub
+
+    ''' <summary>A step that picks a file in the open-file dialog.</summary>
+    Public Function ChooseFile(ByVal path As String) As Action(Of Form)
+        Return Sub(dialog)
+                   FindAll(Of ComboBox)(dialog).First(Function(c) c.Text = "").Text = path
+                   Click("Open")(dialog)
+               End Sub
+    End Function
+
+    ''' <summary>An image file of one colour in the data folder.</summary>
+    Public Function ImageFile(ByVal name As String, ByVal colour As Color, ByVal width As Integer, ByVal height As Integer) As String
+        Dim picture As New Bitmap(width, height)
+        Graphics.FromImage(picture).Clear(colour)
+        picture.Save(name, Imaging.ImageFormat.Png)
+        Return IO.Path.GetFullPath(name)
+    End Function
+
+    ''' <summary>Whether any pixel in the rectangle is dark: ink of text or a line.</summary>
+    Public Function Inked(ByVal page As Bitmap, ByVal area As Rectangle) As Boolean
+        For x As Integer = area.Left To area.Right - 1
+            For y As Integer = area.Top To area.Bottom - 1
+                If page.GetPixel(x, y).GetBrightness() < 0.4 Then Return True
+            Next
+        Next
+        Return False
+    End Function
 
     Public Function FindAll(Of T As Control)(ByVal parent As Control) As List(Of T)
         Dim found As New List(Of T)
