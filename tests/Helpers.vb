@@ -63,13 +63,23 @@ Public Module Helpers
         lastDialog = dialog
         ' A dialog that closes may be shown again, as the same window.
         AddHandler dialog.VisibleChanged, Sub() If Not dialog.Visible And dialog Is lastDialog Then lastDialog = Nothing
-        steps.Dequeue()(dialog)
+        ' Done after the tick, so that a dialog the step opens gets its own step.
+        Dim thisStep As Action(Of Form) = steps.Dequeue()
+        dialog.BeginInvoke(New MethodInvoker(Sub()
+                                                 Try
+                                                     thisStep(dialog)
+                                                 Catch failed As Exception
+                                                     ' A step that fails closes its dialog, so the test fails, not hangs.
+                                                     Console.WriteLine(failed)
+                                                     dialog.Close()
+                                                 End Try
+                                             End Sub))
         If steps.Count = 0 Then dialogTimer.Stop()
     End Sub
 
     ''' <summary>A step that clicks the dialog's button of that text.</summary>
     Public Function Click(ByVal text As String) As Action(Of Form)
-        Return Sub(dialog) FindAll(Of Button)(dialog).First(Function(b) b.Text.Replace("&", "").Trim() = text).PerformClick()
+        Return Sub(dialog) FindAll(Of Button)(dialog).First(Function(b) b.Visible And b.Text.Replace("&", "").Trim() = text).PerformClick()
     End Function
 
     ''' <summary>Types text into the dialog's first text box and presses the button.</summary>

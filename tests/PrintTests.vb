@@ -1,0 +1,82 @@
+Imports System.Drawing.Printing
+''' <summary>Print, printer setup and export, from the Print button as a user runs them.</summary>
+Public Class PrintTests
+
+    ''' <summary>The main window printing into page images instead of to the printer.</summary>
+    Private Function PrintToPreview(ByVal form As Letterhead) As PreviewPrintController
+        Dim preview As New PreviewPrintController
+        form.PrintDocument1.PrintController = preview
+        Return preview
+    End Function
+
+    <Fact>
+    Public Sub PrintSendsTheLetterheadAndTheTickedPaymentOptions()
+        Dim form As Letterhead = OpenDesigner()
+        Dim preview As PreviewPrintController = PrintToPreview(form)
+        TypeInto(form.NameBox, "WWWWWW")
+        Raise(form.NameDisplayLabel, "MouseDown", Mouse(0, 0))
+        Raise(form.DisplayPanel, "MouseMove", Mouse(300, 100))
+        Raise(form.DisplayPanel, "MouseUp", Mouse(300, 100))
+        form.UnderlineCheck.Checked = True
+        form.Pay1Check.Checked = True
+        form.Pay1Box1.Text = "Bpay"
+        form.Pay1Box2.Text = "WWWWWW"
+        form.Pay2Box1.Text = "WWWWWW"
+        OnDialogs(Click("Yes"), Click("Print"))
+        form.PrintBut.PerformClick()
+
+        ' The page image has a pixel for each hundredth of an inch, as the layout does.
+        Dim page As New Bitmap(preview.GetPreviewPageInfo()(0).Image)
+        Assert.True(Inked(page, New Rectangle(300, 100, 60, 18)))
+        Assert.True(Inked(page, New Rectangle(400, 199, 1, 3)))
+        ' The second line of payment option 1 beside its image; option 2 is not ticked.
+        Assert.True(Inked(page, New Rectangle(119, 979, 60, 18)))
+        Assert.False(Inked(page, New Rectangle(119, 998, 60, 18)))
+        Assert.False(Inked(page, New Rectangle(60, 1030, 300, 60)))
+
+        ' Answering No prints no payment options.
+        OnDialogs(Click("No"), Click("Print"))
+        form.PrintBut.PerformClick()
+        page = New Bitmap(preview.GetPreviewPageInfo()(0).Image)
+        Assert.False(Inked(page, New Rectangle(60, 960, 300, 60)))
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PrinterSetupPrintsTheCopiesChosenAndCancelPrintsNothing()
+        Dim form As Letterhead = OpenDesigner()
+        PrintToPreview(form)
+        Dim pages As Integer = 0
+        AddHandler form.PrintDocument1.PrintPage, Sub() pages += 1
+        OnDialogs(Click("No"), Click("Printer setup"),
+                  Sub(d)
+                      FindAll(Of NumericUpDown)(d).First().Value = 3
+                      Click("OK")(d)
+                  End Sub)
+        form.PrintBut.PerformClick()
+        Assert.Equal(3, pages)
+
+        OnDialogs(Click("No"), Click("Printer setup"), Click("Cancel"))
+        form.PrintBut.PerformClick()
+        Assert.Equal(3, pages)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheChosenFormatAndCancelWritesNothing()
+        Dim form As Letterhead = OpenDesigner()
+        TypeInto(form.NameBox, "Acme")
+        OnDialogs(Click("No"), Click("Export to a file"), Click("Word"))
+        form.PrintBut.PerformClick()
+        Assert.Contains("<img src=""BWlist1_1.jpg""", IO.File.ReadAllText("documents/BWlist1.DOC"))
+        Assert.True(IO.File.Exists("documents/BWlist1_1.jpg"))
+
+        OnDialogs(Click("No"), Click("Export to a file"), Click("Cancel"))
+        form.PrintBut.PerformClick()
+        OnDialogs(Click("No"), Click("Cancel"))
+        form.PrintBut.PerformClick()
+        Assert.Equal(2, IO.Directory.GetFiles("documents").Length)
+        form.Close()
+    End Sub
+
+End Class
