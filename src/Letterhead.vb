@@ -570,6 +570,8 @@ Partial Public Class Letterhead
         If e.KeyCode = Keys.F1 Then
             NameBox.Focus()
             HelpBut_Click(HelpBut, Nothing)
+            ' Handled here, so the text box's own F1 does not open the page a second time.
+            e.Handled = True
         End If
         If e.KeyCode = Keys.F9 Then
             Pay1FontBut.Focus()
