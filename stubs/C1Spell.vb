@@ -91,6 +91,7 @@ Namespace C1.Win.C1Spell
                 top += 36
             Next
             form.ShowDialog()
+            form.Dispose()
             Select Case answer
                 Case "Change"
                     Return changeTo.Text

@@ -37,7 +37,7 @@ Public Class FontImagePinTests
         Assert.Equal(Color.Red, form.NameDisplayLabel.ForeColor)
         Assert.Equal("1", Trim(HEAD0(Letterhead.PAY2TEXT).ittype0))
         Assert.Equal("Green", Trim(HEAD0(Letterhead.PAY2TEXT).colorname0))
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -65,7 +65,7 @@ Public Class FontImagePinTests
         form.LogoClearBut.PerformClick()
         Assert.Equal("", Trim(HEAD0(Letterhead.LOGO).textdata0))
         Assert.Equal(Color.White.ToArgb(), CType(form.LogoImagePanel.BackgroundImage, Bitmap).GetPixel(0, 0).ToArgb())
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -98,7 +98,7 @@ Public Class FontImagePinTests
         OnDialogs(Sub(d) Answer(d, "1234"), closePins)
         form.PinNumbersBut.PerformClick()
         Assert.True(opened)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -129,7 +129,7 @@ Public Class FontImagePinTests
         Assert.False(digit.SuppressKeyPress)
         Assert.Equal("0", pasted)
         Assert.Equal("777", shown)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
 End Class

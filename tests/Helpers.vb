@@ -26,6 +26,17 @@ Public Module Helpers
         Return form
     End Function
 
+    ''' <summary>
+    ''' Closes the main window and disposes the dialogs that the program keeps as default
+    ''' instances, here on the window's thread: Mono fails to dispose a window in the finalizer.
+    ''' </summary>
+    Public Sub CloseDesigner(ByVal form As Letterhead)
+        form.Close()
+        Global.Designer.My.MyProject.Forms.PINDialog = Nothing
+        Global.Designer.My.MyProject.Forms.PasswordForm = Nothing
+        Global.Designer.My.MyProject.Forms.utilform = Nothing
+    End Sub
+
     Public Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
         target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
@@ -92,16 +103,23 @@ Public Module Helpers
     Public Function ChooseFile(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
                    FindAll(Of ComboBox)(dialog).First(Function(c) c.Text = "").Text = path
+                   ' Mono's file dialog hangs if Open is pressed while it still makes thumbnails.
+                   Dim waitUntil As Date = Now.AddSeconds(1)
+                   Do While Now < waitUntil
+                       Application.DoEvents()
+                       Threading.Thread.Sleep(10)
+                   Loop
                    Click("Open")(dialog)
                End Sub
     End Function
 
-    ''' <summary>An image file of one colour in the data folder.</summary>
+    ''' <summary>An image file of one colour, in a folder of its own.</summary>
     Public Function ImageFile(ByVal name As String, ByVal colour As Color, ByVal width As Integer, ByVal height As Integer) As String
         Dim picture As New Bitmap(width, height)
         Graphics.FromImage(picture).Clear(colour)
-        picture.Save(name, Imaging.ImageFormat.Png)
-        Return IO.Path.GetFullPath(name)
+        IO.Directory.CreateDirectory("pictures")
+        picture.Save(IO.Path.Combine("pictures", name), Imaging.ImageFormat.Png)
+        Return IO.Path.GetFullPath(IO.Path.Combine("pictures", name))
     End Function
 
     ''' <summary>Whether any pixel in the rectangle is dark: ink of text or a line.</summary>

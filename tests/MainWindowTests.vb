@@ -21,7 +21,7 @@ Public Class MainWindowTests
         Assert.True(form.NameDisplayLabel.Font.Bold)
         ' A line never saved shows in black, not in the blank colour.
         Assert.Equal(Color.Black, form.AddressDisplayLabel.ForeColor)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -35,7 +35,7 @@ Public Class MainWindowTests
             Assert.Equal("line " & n, labels(n).Text)
         Next
         Assert.Equal("line 0", form.biznamelabel.Text)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -58,7 +58,7 @@ Public Class MainWindowTests
         Raise(form.DisplayPanel, "MouseUp", Mouse(200, 150))
         Assert.Equal(New Size(192, 142), form.LogoImagePanel.Size)
         Assert.Equal("192", Trim(HEAD0(Letterhead.LOGO).width0))
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -81,7 +81,7 @@ Public Class MainWindowTests
         OnDialogs(Sub(d) Answer(d, "7"))
         form.copyBut.PerformClick()
         Assert.Equal("Third", form.NameBox.Text)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -106,7 +106,7 @@ Public Class MainWindowTests
         Assert.True(form.UnderlineCheck.Checked)
         Assert.True(form.PrintAlignCheck.Checked)
         Assert.Equal(home, form.TaxInvoiceDisplayLabel.Location)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -125,7 +125,7 @@ Public Class MainWindowTests
         Assert.Equal("Direct Debit", form.Pay3Box1.Text)
         Assert.Equal("BSB 062-000", form.Pay3Box2.Text)
         Assert.Equal("Account 1234 5678", form.Pay3Box3.Text)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -148,7 +148,7 @@ Public Class MainWindowTests
         End While
         Assert.Equal(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Letterhead).Assembly.Location), "dzmain.htm"), IO.File.ReadAllText(opened).Trim())
         Assert.True(IO.File.Exists(IO.File.ReadAllText(opened).Trim()))
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -159,7 +159,7 @@ Public Class MainWindowTests
         Assert.True(form.Visible)
         form.Tminbut.PerformClick()
         Assert.Equal(FormWindowState.Minimized, form.WindowState)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -176,7 +176,7 @@ Public Class MainWindowTests
 
         Dim form As Letterhead = OpenDesigner(keepFolder:=True)
         Assert.Equal("Saved on OK", form.NameBox.Text)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
 End Class

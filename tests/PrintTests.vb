@@ -39,7 +39,7 @@ Public Class PrintTests
         form.PrintBut.PerformClick()
         page = New Bitmap(preview.GetPreviewPageInfo()(0).Image)
         Assert.False(Inked(page, New Rectangle(60, 960, 300, 60)))
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -59,7 +59,7 @@ Public Class PrintTests
         OnDialogs(Click("No"), Click("Printer setup"), Click("Cancel"))
         form.PrintBut.PerformClick()
         Assert.Equal(3, pages)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -76,7 +76,7 @@ Public Class PrintTests
         OnDialogs(Click("No"), Click("Cancel"))
         form.PrintBut.PerformClick()
         Assert.Equal(2, IO.Directory.GetFiles("documents").Length)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
 End Class

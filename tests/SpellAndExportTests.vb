@@ -17,7 +17,7 @@ Public Class SpellAndExportTests
         Assert.Equal("Best Plumbing", form.NameBox.Text)
         Assert.Equal("Sydny 2000", form.CityBox.Text)
         Assert.False(reachedSpare1)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -30,7 +30,7 @@ Public Class SpellAndExportTests
         Assert.Equal(Color.Red, form.AddressBox.ForeColor)
         form.AddressBox.Text = "12 High Street"
         Assert.Equal(normal, form.AddressBox.ForeColor)
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     <Fact>
@@ -59,7 +59,7 @@ Public Class SpellAndExportTests
         Assert.Equal(Color.FromArgb(255, 0, 0).ToArgb(), Quantise(jpeg.GetPixel(70, 70)))
         Assert.True(Inked(jpeg, New Rectangle(300, 100, 60, 18)))
         Assert.False(Inked(jpeg, New Rectangle(300, 130, 60, 18)))
-        form.Close()
+        CloseDesigner(form)
     End Sub
 
     ''' <summary>A colour rounded to full or no red, green and blue, as JPEG and PDF blur it.</summary>
