@@ -41,6 +41,16 @@ Public Module Helpers
         target.GetType().GetMethod("On" & name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {e})
     End Sub
 
+    ''' <summary>
+    ''' Drags an item of the layout as the mouse does: pressed on the item at grab, moved and let go
+    ''' over the layout at drop (the item is disabled while dragged, so the layout has the mouse).
+    ''' </summary>
+    Public Sub Drag(ByVal form As Letterhead, ByVal item As Control, ByVal grab As Point, ByVal drop As Point)
+        Raise(item, "MouseDown", Mouse(grab.X, grab.Y))
+        Raise(form.DisplayPanel, "MouseMove", Mouse(drop.X, drop.Y))
+        Raise(form.DisplayPanel, "MouseUp", Mouse(drop.X, drop.Y))
+    End Sub
+
     Public Function Mouse(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left) As MouseEventArgs
         Return New MouseEventArgs(button, 1, x, y, 0)
     End Function

@@ -43,9 +43,7 @@ Public Class MainWindowTests
         Dim form As Letterhead = OpenDesigner()
         TypeInto(form.NameBox, "Acme")
 
-        Raise(form.NameDisplayLabel, "MouseDown", Mouse(5, 5))
-        Raise(form.DisplayPanel, "MouseMove", Mouse(305, 105))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(305, 105))
+        Drag(form, form.NameDisplayLabel, New Point(5, 5), New Point(305, 105))
         Assert.Equal(New Point(300, 100), form.NameDisplayLabel.Location)
         Assert.Equal("300", Trim(HEAD0(1).leftpos0))
         Assert.Equal("100", Trim(HEAD0(1).toppos0))
@@ -53,9 +51,7 @@ Public Class MainWindowTests
         Assert.Equal(Format(100, "0.0"), form.CursorLabelX.Text)
 
         ' The logo starts as Clear leaves it, 100 by 100 at 20, 20.
-        Raise(form.logoResizeLabel, "MouseDown", Mouse(2, 2))
-        Raise(form.DisplayPanel, "MouseMove", Mouse(200, 150))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(200, 150))
+        Drag(form, form.logoResizeLabel, New Point(2, 2), New Point(200, 150))
         Assert.Equal(New Size(192, 142), form.LogoImagePanel.Size)
         Assert.Equal("192", Trim(HEAD0(Letterhead.LOGO).width0))
         CloseDesigner(form)
@@ -89,9 +85,7 @@ Public Class MainWindowTests
         Dim form As Letterhead = OpenDesigner()
         ' Its place in the designer, where the lock puts it.
         Dim home As New Point(515, 70)
-        Raise(form.TaxInvoiceDisplayLabel, "MouseDown", Mouse(5, 5))
-        Raise(form.DisplayPanel, "MouseMove", Mouse(405, 105))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(405, 105))
+        Drag(form, form.TaxInvoiceDisplayLabel, New Point(5, 5), New Point(405, 105))
         Assert.NotEqual(home, form.TaxInvoiceDisplayLabel.Location)
 
         form.UnderlineCheck.Checked = True

@@ -14,9 +14,7 @@ Public Class PrintTests
         Dim form As Letterhead = OpenDesigner()
         Dim preview As PreviewPrintController = PrintToPreview(form)
         TypeInto(form.NameBox, "WWWWWW")
-        Raise(form.NameDisplayLabel, "MouseDown", Mouse(0, 0))
-        Raise(form.DisplayPanel, "MouseMove", Mouse(300, 100))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(300, 100))
+        Drag(form, form.NameDisplayLabel, New Point(0, 0), New Point(300, 100))
         form.UnderlineCheck.Checked = True
         form.Pay1Check.Checked = True
         form.Pay1Box1.Text = "Bpay"

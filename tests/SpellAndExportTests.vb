@@ -41,9 +41,7 @@ Public Class SpellAndExportTests
         form.LogoImageBut.PerformClick()
         Assert.Equal(logo, Trim(HEAD0(Letterhead.LOGO).textdata0))
         TypeInto(form.NameBox, "WWWWWW")
-        Raise(form.NameDisplayLabel, "MouseDown", Mouse(0, 0))
-        Raise(form.DisplayPanel, "MouseMove", Mouse(300, 100))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(300, 100))
+        Drag(form, form.NameDisplayLabel, New Point(0, 0), New Point(300, 100))
 
         OnDialogs(Click("No"), Click("Export to a file"), Click("PDF"))
         form.PrintBut.PerformClick()
