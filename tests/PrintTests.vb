@@ -17,6 +17,8 @@ Public Class PrintTests
         Drag(form, form.NameDisplayLabel, New Point(0, 0), New Point(300, 100))
         form.UnderlineCheck.Checked = True
         form.Pay1Check.Checked = True
+        OnDialogs(ChooseFile(ImageFile("bpay.png", Color.Blue, 53, 57)))
+        form.Pay1ImageBut.PerformClick()
         form.Pay1Box1.Text = "Bpay"
         form.Pay1Box2.Text = "WWWWWW"
         form.Pay2Box1.Text = "WWWWWW"
@@ -27,7 +29,8 @@ Public Class PrintTests
         Dim page As New Bitmap(preview.GetPreviewPageInfo()(0).Image)
         Assert.True(Inked(page, New Rectangle(300, 100, 60, 18)))
         Assert.True(Inked(page, New Rectangle(400, 199, 1, 3)))
-        ' The second line of payment option 1 beside its image; option 2 is not ticked.
+        ' Payment option 1: its image, and its second line beside it; option 2 is not ticked.
+        Assert.Equal(Color.Blue.ToArgb(), page.GetPixel(86, 988).ToArgb())
         Assert.True(Inked(page, New Rectangle(119, 979, 60, 18)))
         Assert.False(Inked(page, New Rectangle(119, 998, 60, 18)))
         Assert.False(Inked(page, New Rectangle(60, 1030, 300, 60)))
