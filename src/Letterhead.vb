@@ -378,7 +378,9 @@ Partial Public Class Letterhead
     '   History:    none
     '   Date:       03/04/08
     '   *******************************************************************************
-    Private Sub DisplayPanel_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DisplayPanel.MouseUp
+    Private Sub DisplayPanel_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DisplayPanel.MouseUp, NameDisplayLabel.MouseUp, AddressDisplayLabel.MouseUp, _
+        CityDisplayLabel.MouseUp, PhoneDisplayLabel.MouseUp, ABNDisplayLabel.MouseUp, EmailDisplayLabel.MouseUp, Spare1Displaylabel.MouseUp, Spare2DisplayLabel.MouseUp, _
+        TaxInvoiceDisplayLabel.MouseUp, LogoImagePanel.MouseUp, logoResizeLabel.MouseUp
         Dim i As Integer
 
         If MouseIsDown = 1 Then

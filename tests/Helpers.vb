@@ -42,13 +42,15 @@ Public Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Drags an item of the layout as the mouse does: pressed on the item at grab, moved and let go
-    ''' over the layout at drop (the item is disabled while dragged, so the layout has the mouse).
+    ''' Drags an item of the layout as the mouse does under Mono: pressed on the item at grab, moved
+    ''' over the layout to drop (the item is disabled while dragged, so the layout has the moves), let
+    ''' go with the release on the item itself, then moved on over the layout.
     ''' </summary>
     Public Sub Drag(ByVal form As Letterhead, ByVal item As Control, ByVal grab As Point, ByVal drop As Point)
         Raise(item, "MouseDown", Mouse(grab.X, grab.Y))
         Raise(form.DisplayPanel, "MouseMove", Mouse(drop.X, drop.Y))
-        Raise(form.DisplayPanel, "MouseUp", Mouse(drop.X, drop.Y))
+        Raise(item, "MouseUp", Mouse(grab.X, grab.Y))
+        Raise(form.DisplayPanel, "MouseMove", Mouse(drop.X - 40, drop.Y - 30))
     End Sub
 
     Public Function Mouse(ByVal x As Integer, ByVal y As Integer, Optional ByVal button As MouseButtons = MouseButtons.Left) As MouseEventArgs
