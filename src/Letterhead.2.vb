@@ -397,13 +397,14 @@ endloop:
         If thefont.Underline Then HEAD0(rcnum).underline0 = "1" Else HEAD0(rcnum).underline0 = "0"
     End Sub
     ''' <summary>
-    ''' The Font that a record names; a record with no font name gives a default font.
+    ''' The Font that a record names; a record with no font name (a name never set reads back from
+    ''' the file as NULs) gives a default font.
     ''' </summary>
     Private Function GetFontFromRecord(ByVal rcnum As Integer) As Font
 
         Dim style As FontStyle = FontStyle.Regular
 
-        If Trim(HEAD0(rcnum).fontname0) = "" Then Return New Font("Microsoft Sans Serif", 12)
+        If Trim(Replace(HEAD0(rcnum).fontname0, Chr(0), "")) = "" Then Return New Font("Microsoft Sans Serif", 12)
         If Trim(HEAD0(rcnum).boldtype0) = "1" Then style = style Or FontStyle.Bold
         If Trim(HEAD0(rcnum).ittype0) = "1" Then style = style Or FontStyle.Italic
         If Trim(HEAD0(rcnum).underline0) = "1" Then style = style Or FontStyle.Underline

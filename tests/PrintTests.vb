@@ -40,6 +40,16 @@ Public Class PrintTests
         form.PrintBut.PerformClick()
         page = New Bitmap(preview.GetPreviewPageInfo()(0).Image)
         Assert.False(Inked(page, New Rectangle(60, 960, 300, 60)))
+
+        ' Saved, then read back as a restart reads it: option 1's font was never chosen.
+        form.headopt2.Checked = True
+        CloseDesigner(form)
+        form = OpenDesigner(keepFolder:=True)
+        preview = PrintToPreview(form)
+        OnDialogs(Click("Yes"), Click("Print"))
+        form.PrintBut.PerformClick()
+        page = New Bitmap(preview.GetPreviewPageInfo()(0).Image)
+        Assert.True(Inked(page, New Rectangle(119, 979, 60, 18)))
         CloseDesigner(form)
     End Sub
 
