@@ -698,15 +698,15 @@ endloop:
     End Function
     ''' <summary>
     ''' Returns a four-slot array whose slot 0 is never set; slots 1 to 3 hold the 33-character
-    ''' fields written by SavePayText. Because the record is trimmed first, a short record leaves
-    ''' the later slots as "".
+    ''' fields written by SavePayText. The record is trimmed at its end only, so a blank first
+    ''' field keeps the others in place, and a short record leaves the later slots as "".
     ''' </summary>
     Private Function SplitPayText(ByVal rcnum As Integer) As String()
 
         Dim temps(3) As String
         Dim mystring As String
 
-        mystring = Trim(HEAD0(rcnum).textdata0)
+        mystring = RTrim(HEAD0(rcnum).textdata0)
 
         If mystring.Length > 0 Then
             temps(1) = Trim(Mid(mystring, 1, 33))

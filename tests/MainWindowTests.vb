@@ -111,6 +111,7 @@ Public Class MainWindowTests
         form.Pay3Box1.Text = "Direct Debit"
         form.Pay3Box2.Text = "BSB 062-000"
         form.Pay3Box3.Text = "Account 1234 5678"
+        form.Pay4Box2.Text = "Cheques to J Smith"
 
         form.headopt2.Checked = True
         form.headopt1.Checked = True
@@ -119,6 +120,9 @@ Public Class MainWindowTests
         Assert.Equal("Direct Debit", form.Pay3Box1.Text)
         Assert.Equal("BSB 062-000", form.Pay3Box2.Text)
         Assert.Equal("Account 1234 5678", form.Pay3Box3.Text)
+        ' A blank first line keeps the second in its own box.
+        Assert.Equal("", form.Pay4Box1.Text)
+        Assert.Equal("Cheques to J Smith", form.Pay4Box2.Text)
         CloseDesigner(form)
     End Sub
 
