@@ -166,10 +166,10 @@ Partial Class Letterhead
         'UnderlineLabel
         '
         Me.UnderlineLabel.BackColor = System.Drawing.Color.Black
-        Me.UnderlineLabel.Location = New System.Drawing.Point(PAY2TEXT, 189)
+        Me.UnderlineLabel.Location = New System.Drawing.Point(10, 189)
         Me.UnderlineLabel.Name = "UnderlineLabel"
         Me.UnderlineLabel.Size = New System.Drawing.Size(767, 1)
-        Me.UnderlineLabel.TabIndex = PAY2TEXT
+        Me.UnderlineLabel.TabIndex = 10
         Me.UnderlineLabel.Text = "Label1"
         '
         'Spare2DisplayLabel
@@ -178,9 +178,9 @@ Partial Class Letterhead
         Me.Spare2DisplayLabel.AutoSize = True
         Me.Spare2DisplayLabel.BackColor = System.Drawing.Color.LightYellow
         Me.Spare2DisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
-        Me.Spare2DisplayLabel.Location = New System.Drawing.Point(PAY3PIC, 87)
+        Me.Spare2DisplayLabel.Location = New System.Drawing.Point(15, 87)
         Me.Spare2DisplayLabel.Name = "Spare2DisplayLabel"
-        Me.Spare2DisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.Spare2DisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.Spare2DisplayLabel.TabIndex = 8
         Me.Spare2DisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.Spare2DisplayLabel.Text = "Label8"
@@ -192,9 +192,9 @@ Partial Class Letterhead
         Me.Spare1Displaylabel.AutoSize = True
         Me.Spare1Displaylabel.BackColor = System.Drawing.Color.LightYellow
         Me.Spare1Displaylabel.Cursor = System.Windows.Forms.Cursors.SizeAll
-        Me.Spare1Displaylabel.Location = New System.Drawing.Point(PAY3PIC, 59)
+        Me.Spare1Displaylabel.Location = New System.Drawing.Point(15, 59)
         Me.Spare1Displaylabel.Name = "Spare1Displaylabel"
-        Me.Spare1Displaylabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.Spare1Displaylabel.Size = New System.Drawing.Size(39, 13)
         Me.Spare1Displaylabel.TabIndex = 7
         Me.Spare1Displaylabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.Spare1Displaylabel.Text = "Label7"
@@ -208,7 +208,7 @@ Partial Class Letterhead
         Me.EmailDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
         Me.EmailDisplayLabel.Location = New System.Drawing.Point(418, 60)
         Me.EmailDisplayLabel.Name = "EmailDisplayLabel"
-        Me.EmailDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.EmailDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.EmailDisplayLabel.TabIndex = 6
         Me.EmailDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.EmailDisplayLabel.Text = "Label6"
@@ -222,7 +222,7 @@ Partial Class Letterhead
         Me.ABNDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
         Me.ABNDisplayLabel.Location = New System.Drawing.Point(418, 85)
         Me.ABNDisplayLabel.Name = "ABNDisplayLabel"
-        Me.ABNDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.ABNDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.ABNDisplayLabel.TabIndex = 5
         Me.ABNDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.ABNDisplayLabel.Text = "Label5"
@@ -236,7 +236,7 @@ Partial Class Letterhead
         Me.PhoneDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
         Me.PhoneDisplayLabel.Location = New System.Drawing.Point(418, 47)
         Me.PhoneDisplayLabel.Name = "PhoneDisplayLabel"
-        Me.PhoneDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.PhoneDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.PhoneDisplayLabel.TabIndex = 4
         Me.PhoneDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.PhoneDisplayLabel.Text = "Label4"
@@ -250,7 +250,7 @@ Partial Class Letterhead
         Me.CityDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
         Me.CityDisplayLabel.Location = New System.Drawing.Point(418, 20)
         Me.CityDisplayLabel.Name = "CityDisplayLabel"
-        Me.CityDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.CityDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.CityDisplayLabel.TabIndex = 3
         Me.CityDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.CityDisplayLabel.Text = "Label3"
@@ -264,7 +264,7 @@ Partial Class Letterhead
         Me.AddressDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
         Me.AddressDisplayLabel.Location = New System.Drawing.Point(418, 7)
         Me.AddressDisplayLabel.Name = "AddressDisplayLabel"
-        Me.AddressDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.AddressDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.AddressDisplayLabel.TabIndex = 2
         Me.AddressDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.AddressDisplayLabel.Text = "Label2"
@@ -276,9 +276,9 @@ Partial Class Letterhead
         Me.NameDisplayLabel.AutoSize = True
         Me.NameDisplayLabel.BackColor = System.Drawing.Color.LightYellow
         Me.NameDisplayLabel.Cursor = System.Windows.Forms.Cursors.SizeAll
-        Me.NameDisplayLabel.Location = New System.Drawing.Point(PAY3PIC, LOGO)
+        Me.NameDisplayLabel.Location = New System.Drawing.Point(15, 17)
         Me.NameDisplayLabel.Name = "NameDisplayLabel"
-        Me.NameDisplayLabel.Size = New System.Drawing.Size(39, PAY1PIC)
+        Me.NameDisplayLabel.Size = New System.Drawing.Size(39, 13)
         Me.NameDisplayLabel.TabIndex = 1
         Me.NameDisplayLabel.Tag = "Hold down left mouse button to move. Right click to change font."
         Me.NameDisplayLabel.Text = "Label1"
@@ -319,7 +319,7 @@ Partial Class Letterhead
         Me.logoResizeLabel.Image = CType(resources.GetObject("logoResizeLabel.Image"), System.Drawing.Image)
         Me.logoResizeLabel.Location = New System.Drawing.Point(106, 62)
         Me.logoResizeLabel.Name = "logoResizeLabel"
-        Me.logoResizeLabel.Size = New System.Drawing.Size(PAY2PIC, PAY2PIC)
+        Me.logoResizeLabel.Size = New System.Drawing.Size(14, 14)
         Me.logoResizeLabel.TabIndex = 0
         '
         'FontDialog1
@@ -501,7 +501,7 @@ Partial Class Letterhead
         Me.topbutpanel.Controls.Add(Me.HelpBut)
         Me.topbutpanel.Controls.Add(Me.texitbut)
         Me.topbutpanel.Controls.Add(Me.Tminbut)
-        Me.topbutpanel.Location = New System.Drawing.Point(685, PAY3TEXT)
+        Me.topbutpanel.Location = New System.Drawing.Point(685, 11)
         Me.topbutpanel.Name = "topbutpanel"
         Me.topbutpanel.Size = New System.Drawing.Size(84, 28)
         Me.topbutpanel.TabIndex = 56
@@ -657,8 +657,8 @@ Partial Class Letterhead
         Me.PaymentOptionsLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PaymentOptionsLabel.Location = New System.Drawing.Point(342, 1)
         Me.PaymentOptionsLabel.Name = "PaymentOptionsLabel"
-        Me.PaymentOptionsLabel.Size = New System.Drawing.Size(102, PAY1PIC)
-        Me.PaymentOptionsLabel.TabIndex = PAY1PIC
+        Me.PaymentOptionsLabel.Size = New System.Drawing.Size(102, 13)
+        Me.PaymentOptionsLabel.TabIndex = 13
         Me.PaymentOptionsLabel.Tag = "Choose which payment options you wish to offer (such as Bpay or Direct Debit)."
         Me.PaymentOptionsLabel.Text = "Payment Options"
         '
@@ -710,7 +710,7 @@ Partial Class Letterhead
         Me.Pay3Box3.MaxLength = 33
         Me.Pay3Box3.Name = "Pay3Box3"
         Me.Pay3Box3.Size = New System.Drawing.Size(223, 21)
-        Me.Pay3Box3.TabIndex = LOGO
+        Me.Pay3Box3.TabIndex = 17
         Me.Pay3Box3.Tag = "Enter the text for this field."
         Me.Pay3Box3.WordWrap = False
         '
@@ -736,7 +736,7 @@ Partial Class Letterhead
         Me.Pay3Box1.MaxLength = 33
         Me.Pay3Box1.Name = "Pay3Box1"
         Me.Pay3Box1.Size = New System.Drawing.Size(223, 21)
-        Me.Pay3Box1.TabIndex = PAY3PIC
+        Me.Pay3Box1.TabIndex = 15
         Me.Pay3Box1.Tag = "Enter the text for this field."
         Me.Pay3Box1.WordWrap = False
         '
@@ -749,7 +749,7 @@ Partial Class Letterhead
         Me.Pay2Box3.MaxLength = 33
         Me.Pay2Box3.Name = "Pay2Box3"
         Me.Pay2Box3.Size = New System.Drawing.Size(223, 21)
-        Me.Pay2Box3.TabIndex = PAY3TEXT
+        Me.Pay2Box3.TabIndex = 11
         Me.Pay2Box3.Tag = "Enter the text for this field."
         Me.Pay2Box3.WordWrap = False
         '
@@ -762,7 +762,7 @@ Partial Class Letterhead
         Me.Pay2Box2.MaxLength = 33
         Me.Pay2Box2.Name = "Pay2Box2"
         Me.Pay2Box2.Size = New System.Drawing.Size(223, 21)
-        Me.Pay2Box2.TabIndex = PAY2TEXT
+        Me.Pay2Box2.TabIndex = 10
         Me.Pay2Box2.Tag = "Enter the text for this field."
         Me.Pay2Box2.WordWrap = False
         '
@@ -847,7 +847,7 @@ Partial Class Letterhead
         Me.Pay3FontBut.Location = New System.Drawing.Point(425, 19)
         Me.Pay3FontBut.Name = "Pay3FontBut"
         Me.Pay3FontBut.Size = New System.Drawing.Size(58, 28)
-        Me.Pay3FontBut.TabIndex = PAY1PIC
+        Me.Pay3FontBut.TabIndex = 13
         Me.Pay3FontBut.Tag = "Choose the font associated with this text."
         Me.Pay3FontBut.Text = "&Font"
         '
@@ -912,7 +912,7 @@ Partial Class Letterhead
         Me.Pay4PicBox.Location = New System.Drawing.Point(489, 82)
         Me.Pay4PicBox.Name = "Pay4PicBox"
         Me.Pay4PicBox.Size = New System.Drawing.Size(53, 57)
-        Me.Pay4PicBox.TabIndex = PAY2PIC
+        Me.Pay4PicBox.TabIndex = 14
         Me.Pay4PicBox.TabStop = False
         Me.Pay4PicBox.Tag = "The image to be shown with this payment option."
         '
@@ -921,7 +921,7 @@ Partial Class Letterhead
         Me.Pay4Check.AutoSize = True
         Me.Pay4Check.Location = New System.Drawing.Point(406, 103)
         Me.Pay4Check.Name = "Pay4Check"
-        Me.Pay4Check.Size = New System.Drawing.Size(PAY3PIC, PAY2PIC)
+        Me.Pay4Check.Size = New System.Drawing.Size(15, 14)
         Me.Pay4Check.TabIndex = 18
         Me.Pay4Check.Tag = "Tick the box to have this payment option displayed on your letterhead."
         '
@@ -939,7 +939,7 @@ Partial Class Letterhead
         Me.Pay3ImageBut.Location = New System.Drawing.Point(425, 49)
         Me.Pay3ImageBut.Name = "Pay3ImageBut"
         Me.Pay3ImageBut.Size = New System.Drawing.Size(58, 28)
-        Me.Pay3ImageBut.TabIndex = PAY2PIC
+        Me.Pay3ImageBut.TabIndex = 14
         Me.Pay3ImageBut.Tag = "Choose an image."
         Me.Pay3ImageBut.Text = "Ima&ge"
         '
@@ -949,7 +949,7 @@ Partial Class Letterhead
         Me.Pay3PicBox.Location = New System.Drawing.Point(489, 19)
         Me.Pay3PicBox.Name = "Pay3PicBox"
         Me.Pay3PicBox.Size = New System.Drawing.Size(53, 57)
-        Me.Pay3PicBox.TabIndex = PAY2TEXT
+        Me.Pay3PicBox.TabIndex = 10
         Me.Pay3PicBox.TabStop = False
         Me.Pay3PicBox.Tag = "The image to be shown with this payment option."
         '
@@ -958,8 +958,8 @@ Partial Class Letterhead
         Me.Pay3Check.AutoSize = True
         Me.Pay3Check.Location = New System.Drawing.Point(406, 40)
         Me.Pay3Check.Name = "Pay3Check"
-        Me.Pay3Check.Size = New System.Drawing.Size(PAY3PIC, PAY2PIC)
-        Me.Pay3Check.TabIndex = PAY4TEXT
+        Me.Pay3Check.Size = New System.Drawing.Size(15, 14)
+        Me.Pay3Check.TabIndex = 12
         Me.Pay3Check.Tag = "Tick the box to have this payment option displayed on your letterhead."
         '
         'Pay2ImageBut
@@ -994,9 +994,9 @@ Partial Class Letterhead
         '
         Me.Pay2Check.AutoSize = True
         Me.Pay2Check.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Pay2Check.Location = New System.Drawing.Point(PAY4TEXT, 103)
+        Me.Pay2Check.Location = New System.Drawing.Point(12, 103)
         Me.Pay2Check.Name = "Pay2Check"
-        Me.Pay2Check.Size = New System.Drawing.Size(PAY3PIC, PAY2PIC)
+        Me.Pay2Check.Size = New System.Drawing.Size(15, 14)
         Me.Pay2Check.TabIndex = 6
         Me.Pay2Check.Tag = "Tick the box to have this payment option displayed on your letterhead."
         '
@@ -1008,7 +1008,7 @@ Partial Class Letterhead
         Me.Pay1Box1.Margin = New System.Windows.Forms.Padding(0)
         Me.Pay1Box1.MaximumSize = New System.Drawing.Size(223, 20)
         Me.Pay1Box1.MaxLength = 33
-        Me.Pay1Box1.MinimumSize = New System.Drawing.Size(223, LOGO)
+        Me.Pay1Box1.MinimumSize = New System.Drawing.Size(223, 17)
         Me.Pay1Box1.Name = "Pay1Box1"
         Me.Pay1Box1.Size = New System.Drawing.Size(223, 21)
         Me.Pay1Box1.TabIndex = 3
@@ -1046,9 +1046,9 @@ Partial Class Letterhead
         'Pay1Check
         '
         Me.Pay1Check.AutoSize = True
-        Me.Pay1Check.Location = New System.Drawing.Point(PAY4TEXT, 40)
+        Me.Pay1Check.Location = New System.Drawing.Point(12, 40)
         Me.Pay1Check.Name = "Pay1Check"
-        Me.Pay1Check.Size = New System.Drawing.Size(PAY3PIC, PAY2PIC)
+        Me.Pay1Check.Size = New System.Drawing.Size(15, 14)
         Me.Pay1Check.TabIndex = 0
         Me.Pay1Check.Tag = "Tick the box to have this payment option displayed on your letterhead."
         '
@@ -1058,7 +1058,7 @@ Partial Class Letterhead
         Me.PO4Label.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PO4Label.Location = New System.Drawing.Point(401, 90)
         Me.PO4Label.Name = "PO4Label"
-        Me.PO4Label.Size = New System.Drawing.Size(25, PAY1PIC)
+        Me.PO4Label.Size = New System.Drawing.Size(25, 13)
         Me.PO4Label.TabIndex = 27
         Me.PO4Label.Text = "F12"
         '
@@ -1068,7 +1068,7 @@ Partial Class Letterhead
         Me.PO3Label.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PO3Label.Location = New System.Drawing.Point(401, 27)
         Me.PO3Label.Name = "PO3Label"
-        Me.PO3Label.Size = New System.Drawing.Size(25, PAY1PIC)
+        Me.PO3Label.Size = New System.Drawing.Size(25, 13)
         Me.PO3Label.TabIndex = 26
         Me.PO3Label.Text = "F11"
         '
@@ -1077,7 +1077,7 @@ Partial Class Letterhead
         Me.PO2Label.AutoSize = True
         Me.PO2Label.Location = New System.Drawing.Point(7, 90)
         Me.PO2Label.Name = "PO2Label"
-        Me.PO2Label.Size = New System.Drawing.Size(25, PAY1PIC)
+        Me.PO2Label.Size = New System.Drawing.Size(25, 13)
         Me.PO2Label.TabIndex = 25
         Me.PO2Label.Text = "F10"
         '
@@ -1085,9 +1085,9 @@ Partial Class Letterhead
         '
         Me.PO1Label.AutoSize = True
         Me.PO1Label.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.PO1Label.Location = New System.Drawing.Point(PAY2TEXT, 27)
+        Me.PO1Label.Location = New System.Drawing.Point(10, 27)
         Me.PO1Label.Name = "PO1Label"
-        Me.PO1Label.Size = New System.Drawing.Size(19, PAY1PIC)
+        Me.PO1Label.Size = New System.Drawing.Size(19, 13)
         Me.PO1Label.TabIndex = 24
         Me.PO1Label.Text = "F9"
         '
@@ -1123,7 +1123,7 @@ Partial Class Letterhead
         Me.Panel2.Controls.Add(Me.CityFontBut)
         Me.Panel2.Controls.Add(Me.EmailLabel)
         Me.Panel2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Panel2.Location = New System.Drawing.Point(PAY3TEXT, 0)
+        Me.Panel2.Location = New System.Drawing.Point(11, 0)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(409, 269)
         Me.Panel2.TabIndex = 0
@@ -1166,7 +1166,7 @@ Partial Class Letterhead
         Me.UnderlineCheck.Location = New System.Drawing.Point(2, 249)
         Me.UnderlineCheck.Name = "UnderlineCheck"
         Me.UnderlineCheck.Size = New System.Drawing.Size(201, 19)
-        Me.UnderlineCheck.TabIndex = LOGO
+        Me.UnderlineCheck.TabIndex = 17
         Me.UnderlineCheck.Tag = "Inserts a line under your letterhead."
         Me.UnderlineCheck.Text = "&Draw a line under the letterhead"
         '
@@ -1177,7 +1177,7 @@ Partial Class Letterhead
         Me.lblHeaderTitle.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.lblHeaderTitle.Location = New System.Drawing.Point(132, 8)
         Me.lblHeaderTitle.Name = "lblHeaderTitle"
-        Me.lblHeaderTitle.Size = New System.Drawing.Size(139, PAY1PIC)
+        Me.lblHeaderTitle.Size = New System.Drawing.Size(139, 13)
         Me.lblHeaderTitle.TabIndex = 24
         Me.lblHeaderTitle.Tag = "Choose what information to display on your letterhead."
         Me.lblHeaderTitle.Text = "Letterhead Information "
@@ -1208,7 +1208,7 @@ Partial Class Letterhead
         Me.Spare2FontBut.Location = New System.Drawing.Point(343, 205)
         Me.Spare2FontBut.Name = "Spare2FontBut"
         Me.Spare2FontBut.Size = New System.Drawing.Size(47, 23)
-        Me.Spare2FontBut.TabIndex = PAY3PIC
+        Me.Spare2FontBut.TabIndex = 15
         Me.Spare2FontBut.Tag = "Choose the font associated with this text."
         Me.Spare2FontBut.Text = "&8 Font"
         '
@@ -1230,7 +1230,7 @@ Partial Class Letterhead
         Me.Spare2Label.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Spare2Label.Location = New System.Drawing.Point(2, 209)
         Me.Spare2Label.Name = "Spare2Label"
-        Me.Spare2Label.Size = New System.Drawing.Size(50, PAY3PIC)
+        Me.Spare2Label.Size = New System.Drawing.Size(50, 15)
         Me.Spare2Label.TabIndex = 21
         Me.Spare2Label.Tag = "Choose what information to display on your letterhead."
         Me.Spare2Label.Text = "Spare 2"
@@ -1249,7 +1249,7 @@ Partial Class Letterhead
         Me.Spare1FontBut.Location = New System.Drawing.Point(343, 179)
         Me.Spare1FontBut.Name = "Spare1FontBut"
         Me.Spare1FontBut.Size = New System.Drawing.Size(47, 23)
-        Me.Spare1FontBut.TabIndex = PAY2PIC
+        Me.Spare1FontBut.TabIndex = 14
         Me.Spare1FontBut.Tag = "Choose the font associated with this text."
         Me.Spare1FontBut.Text = "&7 Font"
         '
@@ -1282,7 +1282,7 @@ Partial Class Letterhead
         Me.PhoneLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PhoneLabel.Location = New System.Drawing.Point(2, 105)
         Me.PhoneLabel.Name = "PhoneLabel"
-        Me.PhoneLabel.Size = New System.Drawing.Size(43, PAY3PIC)
+        Me.PhoneLabel.Size = New System.Drawing.Size(43, 15)
         Me.PhoneLabel.TabIndex = 9
         Me.PhoneLabel.Tag = "Choose what information to display on your letterhead."
         Me.PhoneLabel.Text = "Phone"
@@ -1312,7 +1312,7 @@ Partial Class Letterhead
         Me.PhoneFontBut.Location = New System.Drawing.Point(343, 101)
         Me.PhoneFontBut.Name = "PhoneFontBut"
         Me.PhoneFontBut.Size = New System.Drawing.Size(47, 23)
-        Me.PhoneFontBut.TabIndex = PAY3TEXT
+        Me.PhoneFontBut.TabIndex = 11
         Me.PhoneFontBut.Tag = "Choose the font associated with this text."
         Me.PhoneFontBut.Text = "&4 Font"
         '
@@ -1323,7 +1323,7 @@ Partial Class Letterhead
         Me.NameLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.NameLabel.Location = New System.Drawing.Point(2, 27)
         Me.NameLabel.Name = "NameLabel"
-        Me.NameLabel.Size = New System.Drawing.Size(41, PAY3PIC)
+        Me.NameLabel.Size = New System.Drawing.Size(41, 15)
         Me.NameLabel.TabIndex = 0
         Me.NameLabel.Tag = "Choose what information to display on your letterhead."
         Me.NameLabel.Text = "Name"
@@ -1353,7 +1353,7 @@ Partial Class Letterhead
         Me.Spare1Label.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.Spare1Label.Location = New System.Drawing.Point(2, 183)
         Me.Spare1Label.Name = "Spare1Label"
-        Me.Spare1Label.Size = New System.Drawing.Size(50, PAY3PIC)
+        Me.Spare1Label.Size = New System.Drawing.Size(50, 15)
         Me.Spare1Label.TabIndex = 18
         Me.Spare1Label.Tag = "Choose what information to display on your letterhead."
         Me.Spare1Label.Text = "Spare 1"
@@ -1365,8 +1365,8 @@ Partial Class Letterhead
         Me.ABNLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.ABNLabel.Location = New System.Drawing.Point(2, 131)
         Me.ABNLabel.Name = "ABNLabel"
-        Me.ABNLabel.Size = New System.Drawing.Size(37, PAY3PIC)
-        Me.ABNLabel.TabIndex = PAY4TEXT
+        Me.ABNLabel.Size = New System.Drawing.Size(37, 15)
+        Me.ABNLabel.TabIndex = 12
         Me.ABNLabel.Tag = "Choose what information to display on your letterhead."
         Me.ABNLabel.Text = "A.B.N"
         '
@@ -1413,7 +1413,7 @@ Partial Class Letterhead
         Me.EmailFontBut.Location = New System.Drawing.Point(343, 153)
         Me.EmailFontBut.Name = "EmailFontBut"
         Me.EmailFontBut.Size = New System.Drawing.Size(47, 23)
-        Me.EmailFontBut.TabIndex = PAY1PIC
+        Me.EmailFontBut.TabIndex = 13
         Me.EmailFontBut.Tag = "Choose the font associated with this text."
         Me.EmailFontBut.Text = "&6 Font"
         '
@@ -1435,7 +1435,7 @@ Partial Class Letterhead
         Me.CityLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.CityLabel.Location = New System.Drawing.Point(2, 79)
         Me.CityLabel.Name = "CityLabel"
-        Me.CityLabel.Size = New System.Drawing.Size(53, PAY3PIC)
+        Me.CityLabel.Size = New System.Drawing.Size(53, 15)
         Me.CityLabel.TabIndex = 3
         Me.CityLabel.Tag = "Choose what information to display on your letterhead."
         Me.CityLabel.Text = "City/Post"
@@ -1447,7 +1447,7 @@ Partial Class Letterhead
         Me.AddressLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.AddressLabel.Location = New System.Drawing.Point(2, 53)
         Me.AddressLabel.Name = "AddressLabel"
-        Me.AddressLabel.Size = New System.Drawing.Size(51, PAY3PIC)
+        Me.AddressLabel.Size = New System.Drawing.Size(51, 15)
         Me.AddressLabel.TabIndex = 6
         Me.AddressLabel.Tag = "Choose what information to display on your letterhead."
         Me.AddressLabel.Text = "Address"
@@ -1477,7 +1477,7 @@ Partial Class Letterhead
         Me.ABNFontBut.Location = New System.Drawing.Point(343, 127)
         Me.ABNFontBut.Name = "ABNFontBut"
         Me.ABNFontBut.Size = New System.Drawing.Size(47, 23)
-        Me.ABNFontBut.TabIndex = PAY4TEXT
+        Me.ABNFontBut.TabIndex = 12
         Me.ABNFontBut.Tag = "Choose the font associated with this text."
         Me.ABNFontBut.Text = "&5 Font"
         '
@@ -1495,7 +1495,7 @@ Partial Class Letterhead
         Me.CityFontBut.Location = New System.Drawing.Point(343, 75)
         Me.CityFontBut.Name = "CityFontBut"
         Me.CityFontBut.Size = New System.Drawing.Size(47, 23)
-        Me.CityFontBut.TabIndex = PAY2TEXT
+        Me.CityFontBut.TabIndex = 10
         Me.CityFontBut.Tag = "Choose the font associated with this text."
         Me.CityFontBut.Text = "&3 Font"
         '
@@ -1506,8 +1506,8 @@ Partial Class Letterhead
         Me.EmailLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.EmailLabel.Location = New System.Drawing.Point(2, 157)
         Me.EmailLabel.Name = "EmailLabel"
-        Me.EmailLabel.Size = New System.Drawing.Size(39, PAY3PIC)
-        Me.EmailLabel.TabIndex = PAY3PIC
+        Me.EmailLabel.Size = New System.Drawing.Size(39, 15)
+        Me.EmailLabel.TabIndex = 15
         Me.EmailLabel.Tag = "Choose what information to display on your letterhead."
         Me.EmailLabel.Text = "Email"
         '
@@ -1630,7 +1630,7 @@ Partial Class Letterhead
         Me.LogoLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.LogoLabel.Location = New System.Drawing.Point(88, 3)
         Me.LogoLabel.Name = "LogoLabel"
-        Me.LogoLabel.Size = New System.Drawing.Size(35, PAY1PIC)
+        Me.LogoLabel.Size = New System.Drawing.Size(35, 13)
         Me.LogoLabel.TabIndex = 25
         Me.LogoLabel.Tag = "Your business logo."
         Me.LogoLabel.Text = "Logo"
@@ -1661,7 +1661,7 @@ Partial Class Letterhead
         Me.Panel5.Controls.Add(Me.CursorLabelComma)
         Me.Panel5.Controls.Add(Me.CursorLabelX)
         Me.Panel5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.Panel5.Location = New System.Drawing.Point(426, PAY3PIC)
+        Me.Panel5.Location = New System.Drawing.Point(426, 15)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(207, 32)
         Me.Panel5.TabIndex = 66
@@ -1672,9 +1672,9 @@ Partial Class Letterhead
         Me.CursorPosTitleLabel.AutoSize = True
         Me.CursorPosTitleLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CursorPosTitleLabel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(96, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.CursorPosTitleLabel.Location = New System.Drawing.Point(0, PAY2TEXT)
+        Me.CursorPosTitleLabel.Location = New System.Drawing.Point(0, 10)
         Me.CursorPosTitleLabel.Name = "CursorPosTitleLabel"
-        Me.CursorPosTitleLabel.Size = New System.Drawing.Size(122, PAY1PIC)
+        Me.CursorPosTitleLabel.Size = New System.Drawing.Size(122, 13)
         Me.CursorPosTitleLabel.TabIndex = 0
         Me.CursorPosTitleLabel.Tag = "Displays the position of the cursor over your letterhead."
         Me.CursorPosTitleLabel.Text = "Cursor Position (mm)"
@@ -1692,7 +1692,7 @@ Partial Class Letterhead
         '
         Me.CursorLabelComma.Location = New System.Drawing.Point(153, 8)
         Me.CursorLabelComma.Name = "CursorLabelComma"
-        Me.CursorLabelComma.Size = New System.Drawing.Size(PAY2TEXT, 16)
+        Me.CursorLabelComma.Size = New System.Drawing.Size(10, 16)
         Me.CursorLabelComma.TabIndex = 2
         Me.CursorLabelComma.Text = ","
         Me.CursorLabelComma.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1789,7 +1789,7 @@ Partial Class Letterhead
         '
         Me.helpbox.BackColor = System.Drawing.Color.Transparent
         Me.helpbox.ForeColor = System.Drawing.Color.Indigo
-        Me.helpbox.Location = New System.Drawing.Point(19, PAY1PIC)
+        Me.helpbox.Location = New System.Drawing.Point(19, 13)
         Me.helpbox.Name = "helpbox"
         Me.helpbox.Size = New System.Drawing.Size(748, 16)
         Me.helpbox.TabIndex = 7

@@ -233,7 +233,7 @@ endloop:
 
         If UnderlineCheck.Checked Then
 
-            PrintLine(e, PAY2TEXT, 200, 777, 200)
+            PrintLine(e, 10, 200, 777, 200)
 
         End If
 
@@ -485,7 +485,7 @@ endloop:
         ' also moves.
         If Val(HEAD0(rcnum).leftpos0) = 0 Then sender.Left = DisplayPanel.Width / 2
 
-        If Val(HEAD0(rcnum).toppos0) = 0 Then sender.Top = PAY2TEXT + (20 * rcnum)
+        If Val(HEAD0(rcnum).toppos0) = 0 Then sender.Top = 10 + (20 * rcnum)
         sender.ForeColor = Color.FromName(Trim(HEAD0(rcnum).colorname0))
 
         ' The title label follows the name only when the name is not blank.

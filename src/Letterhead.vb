@@ -460,18 +460,17 @@ Partial Public Class Letterhead
         CursorLabelY.Text = Format(e.Y / 3.94, "0.0")
         If MouseIsDown Then
             If SelectedObject.Equals(logoResizeLabel) Then
-                ' PAY2PIC is used here as a 14 pixel allowance, not as a record number. For
-                ' example, with Top 20, offset_y 5 and e.Y 150, the new height is 150 - 20 - (5 -
-                ' 14) = 139.
-                Dim y As Integer = e.Y - LogoImagePanel.Top - (offset_y - PAY2PIC)
-                Dim x As Integer = e.X - LogoImagePanel.Left - (offset_x - PAY2PIC)
+                ' The size allows 14 pixels for the handle. For example, with Top 20, offset_y 5
+                ' and e.Y 150, the new height is 150 - 20 - (5 - 14) = 139.
+                Dim y As Integer = e.Y - LogoImagePanel.Top - (offset_y - 14)
+                Dim x As Integer = e.X - LogoImagePanel.Left - (offset_x - 14)
                 ' A new size is taken only if it stays over 30 pixels and the logo stays inside
                 ' the panel. The bottom edge must stay above Height - 10 and the right edge left
                 ' of Width - 15. Otherwise the old size is kept.
-                If y > 30 And LogoImagePanel.Top + y < DisplayPanel.Height - PAY2TEXT Then
+                If y > 30 And LogoImagePanel.Top + y < DisplayPanel.Height - 10 Then
                     LogoImagePanel.Height = y
                 End If
-                If x > 30 And LogoImagePanel.Left + x < DisplayPanel.Width - PAY3PIC Then
+                If x > 30 And LogoImagePanel.Left + x < DisplayPanel.Width - 15 Then
                     LogoImagePanel.Width = x
                 End If
             Else
@@ -479,8 +478,8 @@ Partial Public Class Letterhead
                 ' pixels inside the panel. Its left must stay past 10 pixels and its right edge 15
                 ' pixels inside. Each axis is checked on its own, so an object stopped at one edge
                 ' can still slide along it.
-                If (e.Y > PAY2TEXT + offset_y) And (e.Y < (DisplayPanel.Height - 5 - (SelectedObject.height - offset_y))) Then SelectedObject.Top = e.Y - offset_y
-                If (e.X > PAY2TEXT + offset_x) And (e.X < (DisplayPanel.Width - PAY3PIC - (SelectedObject.width - offset_x))) Then SelectedObject.Left = e.X - offset_x
+                If (e.Y > 10 + offset_y) And (e.Y < (DisplayPanel.Height - 5 - (SelectedObject.height - offset_y))) Then SelectedObject.Top = e.Y - offset_y
+                If (e.X > 10 + offset_x) And (e.X < (DisplayPanel.Width - 15 - (SelectedObject.width - offset_x))) Then SelectedObject.Left = e.X - offset_x
                 ' While dragging, the readout shows the object's top-left corner rather than the
                 ' cursor.
                 CursorLabelX.Text = Format(SelectedObject.left / 3.94, "0.0")
