@@ -636,15 +636,15 @@ endloop:
 
                 Return Pay1Box1
 
-            Case 10
+            Case PAY2TEXT
 
                 Return Pay2Box1
 
-            Case 11
+            Case PAY3TEXT
 
                 Return Pay3Box1
 
-            Case 12
+            Case PAY4TEXT
 
                 Return Pay4Box1
 

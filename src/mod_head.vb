@@ -416,7 +416,7 @@ Module mod_head
     ''' With an upper bound of 18, this array has 19 elements, numbered 0 to 18, so
     ''' HEAD0(NUM_RECORDS) is a valid index.
     ''' </summary>
-    Public HEAD0(18) As head
+    Public HEAD0(NUM_RECORDS) As head
 
 
     Public A, Rub As String
