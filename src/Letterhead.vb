@@ -316,19 +316,19 @@ Partial Public Class Letterhead
     End Sub
 
 
-    Private Sub Pay1PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay1ImageBut.Click
+    Private Sub Pay1ImageBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay1ImageBut.Click
         SetPictureBoxImage(Pay1PicBox, PAY1PIC)
     End Sub
 
-    Private Sub Pay2PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay2ImageBut.Click
+    Private Sub Pay2ImageBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay2ImageBut.Click
         SetPictureBoxImage(Pay2PicBox, PAY2PIC)
     End Sub
 
-    Private Sub Pay3PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay3ImageBut.Click
+    Private Sub Pay3ImageBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay3ImageBut.Click
         SetPictureBoxImage(Pay3PicBox, PAY3PIC)
     End Sub
 
-    Private Sub Pay4PicBox_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay4ImageBut.Click
+    Private Sub Pay4ImageBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pay4ImageBut.Click
         SetPictureBoxImage(Pay4PicBox, 16)
     End Sub
 
@@ -497,14 +497,14 @@ Partial Public Class Letterhead
     End Sub
 
     '   *******************************************************************************
-    '   Name:       Form2_MouseLeave
+    '   Name:       Panel2_MouseLeave
     '   Calls       non
     '   Purpose:    Change the help bar message when the mouse leaves a button area
     '   Variables:  non returned
     '   History:    none
     '   Date:       03/04/08
     '   ******************************************************************************
-    Private Sub Form2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.MouseLeave, _
+    Private Sub Panel2_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel2.MouseLeave, _
         NameFontBut.MouseLeave, NameBox.MouseLeave, _
         Spare1FontBut.MouseLeave, Spare1Box.MouseLeave, _
         EmailFontBut.MouseLeave, EmailBox.MouseLeave, _
