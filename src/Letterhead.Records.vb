@@ -203,29 +203,27 @@ endloop:
     ''' </summary>
     Private Sub PrintLetterhead(ByVal e As Object)
 
-        Dim o5 As Integer
+        Dim rcnum As Integer
 
         PrintImage(e, LogoImage, Val(Trim(HEAD0(LOGO).leftpos0)), Val(Trim(HEAD0(LOGO).toppos0)), Val(Trim(HEAD0(LOGO).width0)), Val(Trim(HEAD0(LOGO).height0)))
 
         ' Records 1 to 8 are the eight text lines of the letterhead, in the same order as
         ' GetDisplayLabel.
-        For o5 = 1 To 8
+        For rcnum = 1 To 8
 
-            PFontName = Trim(HEAD0(o5).fontname0)
+            PFontName = Trim(HEAD0(rcnum).fontname0)
 
-            PFontSize = Val(Trim(HEAD0(o5).sizenum0))
+            PFontSize = Val(Trim(HEAD0(rcnum).sizenum0))
 
-            PFontBold = Val(Trim(HEAD0(o5).boldtype0)) = 1
+            PFontBold = Val(Trim(HEAD0(rcnum).boldtype0)) = 1
 
-            PFontItalic = Val(Trim(HEAD0(o5).ittype0)) = 1
+            PFontItalic = Val(Trim(HEAD0(rcnum).ittype0)) = 1
 
-            PFontUnderline = Val(Trim(HEAD0(o5).underline0)) = 1
+            PFontUnderline = Val(Trim(HEAD0(rcnum).underline0)) = 1
 
-            PForeColor = Color.FromName(Trim(HEAD0(o5).colorname0))
+            PForeColor = Color.FromName(Trim(HEAD0(rcnum).colorname0))
 
-            Dim temp5 As String = Trim(HEAD0(o5).textdata0)
-
-            PrintText(e, temp5, Val(HEAD0(o5).leftpos0), Val(HEAD0(o5).toppos0), True)
+            PrintText(e, Trim(HEAD0(rcnum).textdata0), Val(HEAD0(rcnum).leftpos0), Val(HEAD0(rcnum).toppos0), True)
 
         Next
 
